@@ -170,6 +170,7 @@ Public Class Main
                 CkeckNotificationsToolStripMenuItem.Text = "Check for Notifications"
 
             Else
+                Notifications.TextBox1.Text = NO
                 Notifications.Show()
             End If
         Else

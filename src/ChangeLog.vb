@@ -1,0 +1,2 @@
+Public Class ChangeLog
+End Class

@@ -1,0 +1,2 @@
+Public Class Notifications
+End Class

@@ -1,0 +1,2 @@
+Public Class UpdateAvailable
+End Class
