@@ -32,7 +32,7 @@ Partial Class UpdateAvailable
         '
         'UpdateAvailable
         '
-        Me.ClientSize = New System.Drawing.Size(330, 55)
+        Me.ClientSize = New System.Drawing.Size(400, 55)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
