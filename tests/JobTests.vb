@@ -4,7 +4,7 @@ Public Class JobTests
     ' The version that the window shows, which the program's product version must be to the letter.
     Private Const Latest As String = "1.1.0.6"
     Private Shared ReadOnly Site As String = Path.Combine(Path.GetTempPath(), "rng-site-" & Guid.NewGuid().ToString())
-    Private Shared ReadOnly Stand_in As New WebSite(Site, 18080)
+    Private Shared ReadOnly WebSiteStandIn As New WebSite(Site, 18080)
     Private Shared ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
 
     Shared Sub New()
