@@ -11,7 +11,11 @@ Public Class Main
         ' The upper bound is exclusive: with the default 0 and 50 the result is 0 to 49. Both
         ' boxes must hold whole numbers and the first must not exceed the second. Their
         ' nine-character limit keeps values below 999,999,999, inside the Integer range.
-        Label4.Text = randomn.Next(TextBox1.Text, TextBox2.Text)
+        Try
+            Label4.Text = randomn.Next(TextBox1.Text, TextBox2.Text)
+        Catch ex As Exception
+            MessageBox.Show("From and To must be whole numbers, and From must not be greater than To.", "Random Number Generator", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
@@ -19,17 +23,21 @@ Public Class Main
             Dim RN As String
             Dim LN As String
             Dim rq As HttpWebRequest = WebRequest.Create("http://brightleaf-tools.example/programs/random_number_generator/version.txt")
-            Dim rp As HttpWebResponse = rq.GetResponse()
-            Dim sr As New StreamReader(rp.GetResponseStream)
-            RN = sr.ReadToEnd
-            LN = Application.ProductVersion()
-            If RN.Contains(LN) Then
-                Me.Text = "Random Number Generator"
-                MessageBox.Show("You have the latest version of Random Number Generator installed.", "Lumenix Update Plug In v1.5Standalone (OnlyPremium)", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Else
-                Me.Text = "Random Number Generator"
-                UpdateAvailable.Show()
-            End If
+            Try
+                Dim rp As HttpWebResponse = rq.GetResponse()
+                Dim sr As New StreamReader(rp.GetResponseStream)
+                RN = sr.ReadToEnd
+                LN = Application.ProductVersion()
+                If RN.Contains(LN) Then
+                    Me.Text = "Random Number Generator"
+                    MessageBox.Show("You have the latest version of Random Number Generator installed.", "Lumenix Update Plug In v1.5Standalone (OnlyPremium)", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Else
+                    Me.Text = "Random Number Generator"
+                    UpdateAvailable.Show()
+                End If
+            Catch ex As WebException
+                MessageBox.Show("Internet connection is not available at this moment, please try again later", "No network", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         Else
             MessageBox.Show("Internet connection is not available at this moment, please try again later", "No network", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
@@ -111,22 +119,25 @@ Public Class Main
             My.Settings.DefaultLanguage = "Croatian"
         End If
         ' This repeats the menu's update check at startup, but stays silent when the version
-        ' matches and only opens the update window otherwise.
+        ' matches or the site cannot be reached, and only opens the update window otherwise.
         If My.Computer.Network.IsAvailable Then
             Dim RN As String
             Dim LN As String
 
             Dim rq As HttpWebRequest = WebRequest.Create("http://brightleaf-tools.example/programs/random_number_generator/version.txt")
-            Dim rp As HttpWebResponse = rq.GetResponse()
-            Dim sr As New StreamReader(rp.GetResponseStream)
-            RN = sr.ReadToEnd
-            LN = Application.ProductVersion()
-            If RN.Contains(LN) Then
+            Try
+                Dim rp As HttpWebResponse = rq.GetResponse()
+                Dim sr As New StreamReader(rp.GetResponseStream)
+                RN = sr.ReadToEnd
+                LN = Application.ProductVersion()
+                If RN.Contains(LN) Then
 
-            Else
-                Me.Text = "Random Number Generator"
-                UpdateAvailable.Show()
-            End If
+                Else
+                    Me.Text = "Random Number Generator"
+                    UpdateAvailable.Show()
+                End If
+            Catch ex As WebException
+            End Try
         End If
         ' Only the exact string "Yes" shows the change log, and it is switched to "No" so it
         ' appears once.
@@ -159,20 +170,24 @@ Public Class Main
             Dim NO As String
 
             Dim RQ As HttpWebRequest = WebRequest.Create("http://brightleaf-tools.example/notifications/programs/RandomNumberGenerator/Notifications.txt")
-            Dim RP As HttpWebResponse = RQ.GetResponse()
-            Dim SR As New StreamReader(RP.GetResponseStream)
-            NO = SR.ReadToEnd
-            ' The hidden Label7, not the product version, is what the notifications text is
-            ' matched against. Changing its text changes which notices count as already seen.
-            Dim Version As String = Label7.Text
-            If NO.Contains(Version) Then
-                MessageBox.Show("No new notifications to show.", "No new notifications", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                CkeckNotificationsToolStripMenuItem.Text = "Check for Notifications"
+            Try
+                Dim RP As HttpWebResponse = RQ.GetResponse()
+                Dim SR As New StreamReader(RP.GetResponseStream)
+                NO = SR.ReadToEnd
+                ' The hidden Label7, not the product version, is what the notifications text is
+                ' matched against. Changing its text changes which notices count as already seen.
+                Dim Version As String = Label7.Text
+                If NO.Contains(Version) Then
+                    MessageBox.Show("No new notifications to show.", "No new notifications", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    CkeckNotificationsToolStripMenuItem.Text = "Check for Notifications"
 
-            Else
-                Notifications.TextBox1.Text = NO
-                Notifications.Show()
-            End If
+                Else
+                    Notifications.TextBox1.Text = NO
+                    Notifications.Show()
+                End If
+            Catch ex As WebException
+                MessageBox.Show("We lost Secure SSL (HTTPS) connection with ftp:webs_Log_RNG_LumenixSoft . Please try again.", "Lumenix Network Plug In 1.5Standalone (OnlyPremium)", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         Else
             MessageBox.Show("We lost Secure SSL (HTTPS) connection with ftp:webs_Log_RNG_LumenixSoft . Please try again.", "Lumenix Network Plug In 1.5Standalone (OnlyPremium)", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If

@@ -6,6 +6,8 @@ Public Class JobTests
     Private Shared ReadOnly Site As String = Path.Combine(Path.GetTempPath(), "rng-site-" & Guid.NewGuid().ToString())
     Private Shared ReadOnly WebSiteStandIn As New WebSite(Site, 18080)
     Private Shared ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
+    Private Shared ReadOnly VersionTxt As String = Path.Combine(Site, "programs", "random_number_generator", "version.txt")
+    Private Shared ReadOnly NoticesTxt As String = Path.Combine(Site, "notifications", "programs", "RandomNumberGenerator", "Notifications.txt")
 
     Shared Sub New()
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:18080")
@@ -55,11 +57,13 @@ Public Class JobTests
                 Numbers.Add(Window.Label4.Text)
             Next
             Assert.True(Numbers.Count > 1)
+            Window.TextBox1.Text = "abc"
+            Assert.Equal("Random Number Generator", CloseMessageBox(AddressOf Window.Button1.PerformClick))
         End Sub)
     End Sub
 
     <Fact>
-    Public Sub UpdateCheck_OpensUpdateAvailableOnlyWhenVersionTxtLacksTheProductVersion()
+    Public Sub UpdateCheck_OpensUpdateAvailableOnlyWhenVersionTxtLacksTheProductVersion_AndSaysWhenItCannotBeHad()
         OnUi("1.2.0.0", "", Sub()
             Dim Window As Main = LoadedMain()
             Opened(Of UpdateAvailable)().Close()
@@ -72,6 +76,9 @@ Public Class JobTests
             Assert.Equal("Lumenix Update Plug In v1.5Standalone (OnlyPremium)",
                          CloseMessageBox(AddressOf Window.CheckForUpdatesToolStripMenuItem.PerformClick))
             Assert.Null(Opened(Of UpdateAvailable)())
+            File.Delete(VersionTxt)
+            Window = LoadedMain()
+            Assert.Equal("No network", CloseMessageBox(AddressOf Window.CheckForUpdatesToolStripMenuItem.PerformClick))
         End Sub)
     End Sub
 
@@ -104,15 +111,17 @@ Public Class JobTests
             Dim Window As Main = LoadedMain()
             Assert.Equal("No new notifications", CloseMessageBox(AddressOf Window.CkeckNotificationsToolStripMenuItem.PerformClick))
             Assert.Null(Opened(Of Notifications)())
+            File.Delete(NoticesTxt)
+            Assert.Equal("Lumenix Network Plug In 1.5Standalone (OnlyPremium)", CloseMessageBox(AddressOf Window.CkeckNotificationsToolStripMenuItem.PerformClick))
         End Sub)
     End Sub
 
     ' Runs Body on the UI thread with the stand-in serving these files; closes every window after.
     Private Shared Sub OnUi(ByVal Version As String, ByVal Notices As String, ByVal Body As Action)
-        Directory.CreateDirectory(Path.Combine(Site, "programs", "random_number_generator"))
-        Directory.CreateDirectory(Path.Combine(Site, "notifications", "programs", "RandomNumberGenerator"))
-        File.WriteAllText(Path.Combine(Site, "programs", "random_number_generator", "version.txt"), Version)
-        File.WriteAllText(Path.Combine(Site, "notifications", "programs", "RandomNumberGenerator", "Notifications.txt"), Notices)
+        Directory.CreateDirectory(Path.GetDirectoryName(VersionTxt))
+        Directory.CreateDirectory(Path.GetDirectoryName(NoticesTxt))
+        File.WriteAllText(VersionTxt, Version)
+        File.WriteAllText(NoticesTxt, Notices)
         Dim Failure As Exception = Nothing
         Using Done As New Threading.ManualResetEventSlim
             Work.Add(Sub()
