@@ -27,6 +27,7 @@ Public Class Main
                 Dim rp As HttpWebResponse = rq.GetResponse()
                 Dim sr As New StreamReader(rp.GetResponseStream)
                 RN = sr.ReadToEnd
+                sr.Close()
                 LN = Application.ProductVersion()
                 If RN.Contains(LN) Then
                     Me.Text = "Random Number Generator"
@@ -129,6 +130,7 @@ Public Class Main
                 Dim rp As HttpWebResponse = rq.GetResponse()
                 Dim sr As New StreamReader(rp.GetResponseStream)
                 RN = sr.ReadToEnd
+                sr.Close()
                 LN = Application.ProductVersion()
                 If RN.Contains(LN) Then
 
@@ -174,6 +176,7 @@ Public Class Main
                 Dim RP As HttpWebResponse = RQ.GetResponse()
                 Dim SR As New StreamReader(RP.GetResponseStream)
                 NO = SR.ReadToEnd
+                SR.Close()
                 ' The hidden Label7, not the product version, is what the notifications text is
                 ' matched against. Changing its text changes which notices count as already seen.
                 Dim Version As String = Label7.Text
