@@ -149,10 +149,7 @@ Public Class Main
         End If
     End Sub
 
-    ''' <summary>
-    ''' This handler is wired to the Report Bug item, whatever its name says.
-    ''' </summary>
-    Private Sub ShareYourOpinionWithUsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportBugWithUsToolStripMenuItem.Click
+    Private Sub ReportBugWithUsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportBugWithUsToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://brightleaf-tools.example/report-bug")
     End Sub
 
