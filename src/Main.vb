@@ -20,16 +20,16 @@ Public Class Main
 
     Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
         If My.Computer.Network.IsAvailable Then
-            Dim RN As String
-            Dim LN As String
+            Dim LatestVersion As String
+            Dim InstalledVersion As String
             Dim rq As HttpWebRequest = WebRequest.Create("http://brightleaf-tools.example/programs/random_number_generator/version.txt")
             Try
                 Dim rp As HttpWebResponse = rq.GetResponse()
                 Dim sr As New StreamReader(rp.GetResponseStream)
-                RN = sr.ReadToEnd
+                LatestVersion = sr.ReadToEnd
                 sr.Close()
-                LN = Application.ProductVersion()
-                If RN.Contains(LN) Then
+                InstalledVersion = Application.ProductVersion()
+                If LatestVersion.Contains(InstalledVersion) Then
                     Me.Text = "Random Number Generator"
                     MessageBox.Show("You have the latest version of Random Number Generator installed.", "Lumenix Update Plug In v1.5Standalone (OnlyPremium)", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Else
@@ -122,17 +122,17 @@ Public Class Main
         ' This repeats the menu's update check at startup, but stays silent when the version
         ' matches or the site cannot be reached, and only opens the update window otherwise.
         If My.Computer.Network.IsAvailable Then
-            Dim RN As String
-            Dim LN As String
+            Dim LatestVersion As String
+            Dim InstalledVersion As String
 
             Dim rq As HttpWebRequest = WebRequest.Create("http://brightleaf-tools.example/programs/random_number_generator/version.txt")
             Try
                 Dim rp As HttpWebResponse = rq.GetResponse()
                 Dim sr As New StreamReader(rp.GetResponseStream)
-                RN = sr.ReadToEnd
+                LatestVersion = sr.ReadToEnd
                 sr.Close()
-                LN = Application.ProductVersion()
-                If RN.Contains(LN) Then
+                InstalledVersion = Application.ProductVersion()
+                If LatestVersion.Contains(InstalledVersion) Then
 
                 Else
                     Me.Text = "Random Number Generator"
@@ -166,23 +166,23 @@ Public Class Main
     ''' </summary>
     Private Sub CkeckNotificationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkeckNotificationsToolStripMenuItem.Click
         If My.Computer.Network.IsAvailable = True Then
-            Dim NO As String
+            Dim NotificationsText As String
 
             Dim RQ As HttpWebRequest = WebRequest.Create("http://brightleaf-tools.example/notifications/programs/RandomNumberGenerator/Notifications.txt")
             Try
                 Dim RP As HttpWebResponse = RQ.GetResponse()
                 Dim SR As New StreamReader(RP.GetResponseStream)
-                NO = SR.ReadToEnd
+                NotificationsText = SR.ReadToEnd
                 SR.Close()
                 ' The hidden Label7, not the product version, is what the notifications text is
                 ' matched against. Changing its text changes which notices count as already seen.
                 Dim Version As String = Label7.Text
-                If NO.Contains(Version) Then
+                If NotificationsText.Contains(Version) Then
                     MessageBox.Show("No new notifications to show.", "No new notifications", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     CkeckNotificationsToolStripMenuItem.Text = "Check for Notifications"
 
                 Else
-                    Notifications.TextBox1.Text = NO
+                    Notifications.TextBox1.Text = NotificationsText
                     Notifications.Show()
                 End If
             Catch ex As WebException
