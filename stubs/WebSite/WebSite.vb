@@ -19,7 +19,7 @@ Public Class WebSite
                 Dim Body As Byte() = File.ReadAllBytes(FileName)
                 Context.Response.OutputStream.Write(Body, 0, Body.Length)
             Else
-                Context.Response.StatusCode = 404
+                Context.Response.StatusCode = HttpStatusCode.NotFound
             End If
             Context.Response.Close()
         Loop
